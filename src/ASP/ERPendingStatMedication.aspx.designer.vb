@@ -9,6 +9,7 @@ Imports System.Web.UI.WebControls
 Namespace ASP
 Public Class caredesk_erpendingstatmedication_aspx
     Inherits Global.CareDesk_ERPendingStatMedication
+    Implements System.Web.SessionState.IRequiresSessionState
 
     Private Shared __initialized As Boolean
     Private Shared __stringResource As Object
