@@ -10,6 +10,8 @@ WEB_PORT=${WEB_PORT:-8089}
 FCGI_PORT=${FCGI_PORT:-9089}
 PG_BIN=$(ls -d /usr/lib/postgresql/*/bin | tail -n 1)
 PAGE_URL=http://127.0.0.1:$WEB_PORT
+# the database's own data folder, in the postgres user's home, which that user can always reach
+PGDATA=$(getent passwd postgres | cut -d: -f6)/er-pending-stat-medication
 
 build() {
   (cd "$SRC" && npm install --no-audit --no-fund --loglevel=error)
@@ -17,22 +19,20 @@ build() {
 }
 
 pg() { runuser -u postgres -- "$PG_BIN/$@"; }
-db_running() { [ -f "$RUN/pgdata/postmaster.pid" ] && pg pg_ctl -D "$RUN/pgdata" status >/dev/null; }
+db_running() { [ -f "$PGDATA/postmaster.pid" ] && pg pg_ctl -D "$PGDATA" status >/dev/null; }
 db_start() {
-  mkdir -p "$RUN"
   local new=0
-  if [ ! -d "$RUN/pgdata" ]; then
-    install -d -o postgres "$RUN/pgdata"
-    pg initdb -D "$RUN/pgdata" -A trust -U postgres >/dev/null
+  if [ ! -d "$PGDATA" ]; then
+    pg initdb -D "$PGDATA" -A trust -U postgres >/dev/null
     new=1
   fi
-  pg pg_ctl -D "$RUN/pgdata" -l "$RUN/pgdata/server.log" -o "-p $PG_PORT -c listen_addresses=127.0.0.1 -k /tmp" -w start >/dev/null
+  pg pg_ctl -D "$PGDATA" -l "$PGDATA/server.log" -o "-p $PG_PORT -c listen_addresses=127.0.0.1 -k /tmp" -w start >/dev/null
   if [ $new = 1 ]; then
     psql -h 127.0.0.1 -p "$PG_PORT" -U postgres -q -c "CREATE DATABASE cas"
     psql -h 127.0.0.1 -p "$PG_PORT" -U postgres -d cas -q -v ON_ERROR_STOP=1 -f "$SRC/schema.sql" -f "$SRC/sample.sql"
   fi
 }
-db_stop() { pg pg_ctl -D "$RUN/pgdata" -m fast -w stop >/dev/null; }
+db_stop() { pg pg_ctl -D "$PGDATA" -m fast -w stop >/dev/null; }
 
 host_running() { [ -f "$RUN/nginx.pid" ] && kill -0 "$(cat "$RUN/nginx.pid")" 2>/dev/null; }
 host_start() {
@@ -40,6 +40,7 @@ host_start() {
   nohup fastcgi-mono-server4 /applications=/:"$SRC" /socket=tcp:127.0.0.1:"$FCGI_PORT" >"$RUN/fastcgi.log" 2>&1 &
   echo $! >"$RUN/fastcgi.pid"
   cat >"$RUN/nginx.conf" <<CONF
+user $(id -un);
 pid $RUN/nginx.pid;
 error_log $RUN/nginx-error.log;
 events {}
