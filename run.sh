@@ -84,8 +84,8 @@ case "${1:-}" in
     echo "The page:           $PAGE_URL/CareDesk/ERPendingStatMedication.aspx?VisitNo=V1001&pt_no=P5001&DoCode=DR01"
     ;;
   stop)
-    host_running && host_stop
-    db_running && db_stop
+    if host_running; then host_stop; fi
+    if db_running; then db_stop; fi
     ;;
   test)
     build
