@@ -58,7 +58,7 @@ Public Class BusinessLayerTests
             New ERInfusionDto With {.SlNo = started, .StartTime = TestVisit.OrderTime.AddMinutes(5), .GivenBY = "TNU1", .CheckedBy = "", .UserCode = "TNU1"}}, visit.OpnKey)
         Dim pending As DataTable = prescription.LoadGivenERInfusion(visit.OpnKey, "Y", TestVisit.PatientNo, visit.VisitNo)
         Assert.Equal("I-not-started,I-started", Names(pending, "FluidName"))
-        Assert.Equal(",", Names(pending, "GIVENBY").Replace("TNU1", ""))
+        Assert.Equal(",TNU1", Names(pending, "GIVENBY"))
         Assert.Equal("", pending.Rows(0)("StartTime"))
         Assert.Equal("", pending.Rows(1)("EndTime"))
     End Sub
