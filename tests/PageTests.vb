@@ -11,7 +11,9 @@ Public Class PageTests
         visit.AddMedication("Med-given", "TNU1", "TNU2")
         visit.AddInfusion("Inf-pending")
         visit.AddInfusion("Inf-given", "TNU1", "TNU2")
+        visit.AddMedication("Med-<b>marked</b>")
         Dim html As String = New PageSession(visit, "TNU1").Html
+        Assert.Contains("Med-&lt;b&gt;marked&lt;/b&gt;", PageSession.List(html, "Pending STAT Medication"))
         Assert.Contains("Med-pending", PageSession.List(html, "Pending STAT Medication"))
         Assert.Contains("Inf-pending", PageSession.List(html, "Pending Infusion"))
         Dim givenMedication As String = PageSession.List(html, "Given ER Medication")

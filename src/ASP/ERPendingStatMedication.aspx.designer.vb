@@ -144,7 +144,7 @@ Public Class caredesk_erpendingstatmedication_aspx
         target.SetDataBoundString(0, Convert.ToString(Container.DataItem("Slno"), CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, Convert.ToString(Container.DataItem("OrderDate"), CultureInfo.CurrentCulture))
         target.SetDataBoundString(2, Convert.ToString(Container.DataItem("OrderedDRName"), CultureInfo.CurrentCulture))
-        target.SetDataBoundString(3, Convert.ToString(Container.DataItem("FullMedicineName"), CultureInfo.CurrentCulture))
+        target.SetDataBoundString(3, HttpUtility.HtmlEncode(Convert.ToString(Container.DataItem("FullMedicineName"), CultureInfo.CurrentCulture)))
     End Sub
 
     <DebuggerNonUserCode()>
@@ -389,10 +389,10 @@ Public Class caredesk_erpendingstatmedication_aspx
         Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
         Dim Container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
         target.SetDataBoundString(0, Convert.ToString(Container.DataItem("OrderTime"), CultureInfo.CurrentCulture))
-        target.SetDataBoundString(1, Convert.ToString(Container.DataItem("Dosage"), CultureInfo.CurrentCulture))
-        target.SetDataBoundString(2, Convert.ToString(Container.DataItem("UOM"), CultureInfo.CurrentCulture))
-        target.SetDataBoundString(3, Convert.ToString(Container.DataItem("Route"), CultureInfo.CurrentCulture))
-        target.SetDataBoundString(4, Convert.ToString(Container.DataItem("Remarks"), CultureInfo.CurrentCulture))
+        target.SetDataBoundString(1, HttpUtility.HtmlEncode(Convert.ToString(Container.DataItem("Dosage"), CultureInfo.CurrentCulture)))
+        target.SetDataBoundString(2, HttpUtility.HtmlEncode(Convert.ToString(Container.DataItem("UOM"), CultureInfo.CurrentCulture)))
+        target.SetDataBoundString(3, HttpUtility.HtmlEncode(Convert.ToString(Container.DataItem("Route"), CultureInfo.CurrentCulture)))
+        target.SetDataBoundString(4, HttpUtility.HtmlEncode(Convert.ToString(Container.DataItem("Remarks"), CultureInfo.CurrentCulture)))
     End Sub
 
     <DebuggerNonUserCode()>
@@ -551,10 +551,10 @@ Public Class caredesk_erpendingstatmedication_aspx
         target.SetDataBoundString(0, Convert.ToString(Container.DataItem("Slno"), CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, Convert.ToString(Container.DataItem("OrderDate"), CultureInfo.CurrentCulture))
         target.SetDataBoundString(2, Convert.ToString(Container.DataItem("OrderedDRName"), CultureInfo.CurrentCulture))
-        target.SetDataBoundString(3, Convert.ToString(Container.DataItem("FluidName"), CultureInfo.CurrentCulture))
+        target.SetDataBoundString(3, HttpUtility.HtmlEncode(Convert.ToString(Container.DataItem("FluidName"), CultureInfo.CurrentCulture)))
         target.SetDataBoundString(4, Convert.ToString(Container.DataItem("OrderTime"), CultureInfo.CurrentCulture))
-        target.SetDataBoundString(5, Convert.ToString(Container.DataItem("InfTime"), CultureInfo.CurrentCulture))
-        target.SetDataBoundString(6, Convert.ToString(Container.DataItem("Additives"), CultureInfo.CurrentCulture))
+        target.SetDataBoundString(5, HttpUtility.HtmlEncode(Convert.ToString(Container.DataItem("InfTime"), CultureInfo.CurrentCulture)))
+        target.SetDataBoundString(6, HttpUtility.HtmlEncode(Convert.ToString(Container.DataItem("Additives"), CultureInfo.CurrentCulture)))
     End Sub
 
     <DebuggerNonUserCode()>
@@ -1062,11 +1062,11 @@ Public Class caredesk_erpendingstatmedication_aspx
         target.SetDataBoundString(0, Convert.ToString(Container.DataItem("Slno"), CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, Convert.ToString(Container.DataItem("OrderDate"), CultureInfo.CurrentCulture))
         target.SetDataBoundString(2, Convert.ToString(Container.DataItem("OrderedDRName"), CultureInfo.CurrentCulture))
-        target.SetDataBoundString(3, Convert.ToString(Container.DataItem("FullMedicineName"), CultureInfo.CurrentCulture))
+        target.SetDataBoundString(3, HttpUtility.HtmlEncode(Convert.ToString(Container.DataItem("FullMedicineName"), CultureInfo.CurrentCulture)))
         target.SetDataBoundString(4, Convert.ToString(Container.DataItem("OrderTime"), CultureInfo.CurrentCulture))
-        target.SetDataBoundString(5, Convert.ToString(Container.DataItem("Dosage"), CultureInfo.CurrentCulture))
-        target.SetDataBoundString(6, Convert.ToString(Container.DataItem("UOM"), CultureInfo.CurrentCulture))
-        target.SetDataBoundString(7, Convert.ToString(Container.DataItem("Route"), CultureInfo.CurrentCulture))
+        target.SetDataBoundString(5, HttpUtility.HtmlEncode(Convert.ToString(Container.DataItem("Dosage"), CultureInfo.CurrentCulture)))
+        target.SetDataBoundString(6, HttpUtility.HtmlEncode(Convert.ToString(Container.DataItem("UOM"), CultureInfo.CurrentCulture)))
+        target.SetDataBoundString(7, HttpUtility.HtmlEncode(Convert.ToString(Container.DataItem("Route"), CultureInfo.CurrentCulture)))
     End Sub
 
     <DebuggerNonUserCode()>
@@ -1259,7 +1259,7 @@ Public Class caredesk_erpendingstatmedication_aspx
     Public Sub __DataBind__control76(ByVal sender As Object, ByVal e As EventArgs)
         Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
         Dim Container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
-        target.SetDataBoundString(0, Convert.ToString(Container.DataItem("Remarks"), CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, HttpUtility.HtmlEncode(Convert.ToString(Container.DataItem("Remarks"), CultureInfo.CurrentCulture)))
         target.SetDataBoundString(1, Convert.ToString(Container.DataItem("GivenTime"), CultureInfo.CurrentCulture))
     End Sub
 
@@ -1406,10 +1406,10 @@ Public Class caredesk_erpendingstatmedication_aspx
         target.SetDataBoundString(0, Convert.ToString(Container.DataItem("Slno"), CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, Convert.ToString(Container.DataItem("OrderDate"), CultureInfo.CurrentCulture))
         target.SetDataBoundString(2, Convert.ToString(Container.DataItem("OrderedDRName"), CultureInfo.CurrentCulture))
-        target.SetDataBoundString(3, Convert.ToString(Container.DataItem("FluidName"), CultureInfo.CurrentCulture))
+        target.SetDataBoundString(3, HttpUtility.HtmlEncode(Convert.ToString(Container.DataItem("FluidName"), CultureInfo.CurrentCulture)))
         target.SetDataBoundString(4, Convert.ToString(Container.DataItem("OrderTime"), CultureInfo.CurrentCulture))
-        target.SetDataBoundString(5, Convert.ToString(Container.DataItem("InfTime"), CultureInfo.CurrentCulture))
-        target.SetDataBoundString(6, Convert.ToString(Container.DataItem("Additives"), CultureInfo.CurrentCulture))
+        target.SetDataBoundString(5, HttpUtility.HtmlEncode(Convert.ToString(Container.DataItem("InfTime"), CultureInfo.CurrentCulture)))
+        target.SetDataBoundString(6, HttpUtility.HtmlEncode(Convert.ToString(Container.DataItem("Additives"), CultureInfo.CurrentCulture)))
     End Sub
 
     <DebuggerNonUserCode()>
