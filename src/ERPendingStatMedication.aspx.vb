@@ -178,9 +178,9 @@ Public Class CareDesk_ERPendingStatMedication
 
 
                         End If
-                        objERMedicationDto.GivenBY = If(CType(Me.rptItemSelection.Items(i).FindControl("hidGivenBY"), HtmlInputHidden).Value = "", Session.Item("UserCode"), CType(Me.rptItemSelection.Items(i).FindControl("hidGivenBY"), HtmlInputHidden).Value)
+                        objERMedicationDto.GivenBY = Session.Item("UserCode")
                         flag = True
-                        objERMedicationDto.CheckedBy = IIf(CType(Me.rptItemSelection.Items(i).FindControl("chkchecked"), HtmlInputCheckBox).Checked, If(CType(Me.rptItemSelection.Items(i).FindControl("hidChecked"), HtmlInputHidden).Value = "", Session.Item("UserCode"), CType(Me.rptItemSelection.Items(i).FindControl("hidChecked"), HtmlInputHidden).Value), "")
+                        objERMedicationDto.CheckedBy = IIf(CType(Me.rptItemSelection.Items(i).FindControl("chkchecked"), HtmlInputCheckBox).Checked, Session.Item("UserCode"), "")
                         ERMedicationList.Add(objERMedicationDto)
                     End If
 
@@ -260,9 +260,9 @@ Public Class CareDesk_ERPendingStatMedication
                         cGeneral.RunScript(Me, "SetTimePicker();", False)
                         Exit Sub
                     End If
-                    objERInfusionDto.GivenBY = If(CType(Me.rptPendingInf.Items(i).FindControl("hidGivenby"), HtmlInputHidden).Value = "", Session.Item("UserCode"), CType(Me.rptPendingInf.Items(i).FindControl("hidGivenby"), HtmlInputHidden).Value)
+                    objERInfusionDto.GivenBY = Session.Item("UserCode")
                     flag = True
-                    objERInfusionDto.CheckedBy = IIf(CType(Me.rptPendingInf.Items(i).FindControl("chkchecked"), HtmlInputCheckBox).Checked, If(CType(Me.rptPendingInf.Items(i).FindControl("hidChecked"), HtmlInputHidden).Value = "", Session.Item("UserCode"), CType(Me.rptPendingInf.Items(i).FindControl("hidChecked"), HtmlInputHidden).Value), "")
+                    objERInfusionDto.CheckedBy = IIf(CType(Me.rptPendingInf.Items(i).FindControl("chkchecked"), HtmlInputCheckBox).Checked, Session.Item("UserCode"), "")
 
                     If objERInfusionDto.CheckedBy <> "" Then
                         If CType(Me.rptPendingInf.Items(i).FindControl("txtEndTime"), HtmlInputText).Value = "" Then

@@ -47,6 +47,11 @@ Public Class BusinessLayerTests
         Assert.Equal("TNU1", inf("GIVENBY"))
         Assert.Equal("TNU2", inf("CheckedBy"))
         Assert.Equal(0, prescription.LoadGivenERInfusion(visit.OpnKey, "Y", TestVisit.PatientNo, visit.VisitNo).Rows.Count)
+        prescription.SaveERGivenMedication(New List(Of ERMedicationDto) From {
+            New ERMedicationDto With {.SlNo = itemSlno, .GivenTime = given, .GivenBY = "TNU2", .CheckedBy = "TNU2", .USCode = "TNU2"}}, visit.OpnKey)
+        med = prescription.LoadGivenERSTATMedication(visit.OpnKey, "N", TestVisit.PatientNo, visit.VisitNo).Rows(0)
+        Assert.Equal("TNU1", med("GivenBy"))
+        Assert.Equal("TNU2", med("CheckedBy"))
     End Sub
 
     <Fact>

@@ -29,7 +29,8 @@ Public Class PageTests
         Dim given As String = TestVisit.OrderTime.AddMinutes(15).ToString(Format)
         Dim ended As String = TestVisit.OrderTime.AddMinutes(75).ToString(Format)
         Dim answer As String = New PageSession(visit, "TNU2").Save("rptItemSelection$ctl01$txtGivenTime", given,
-            "rptPendingInf$ctl01$txtStartTime", given, "rptPendingInf$ctl01$txtEndTime", ended, "rptPendingInf$ctl01$chkchecked", "on")
+            "rptPendingInf$ctl01$txtStartTime", given, "rptPendingInf$ctl01$txtEndTime", ended, "rptPendingInf$ctl01$chkchecked", "on",
+            "rptItemSelection$ctl01$hidGivenBY", "TNU1", "rptPendingInf$ctl01$hidChecked", "TNU1")
         Assert.Contains("ShowSuccess().delay(8000);", answer)
         Assert.Matches("Med-1(.|\n)*" & given & "(.|\n)*>Nurse Two<", PageSession.List(answer, "Given ER Medication"))
         Assert.Matches("Inf-1(.|\n)*" & given & "(.|\n)*" & ended & "(.|\n)*>Nurse Two<(.|\n)*>Nurse Two<", PageSession.List(answer, "Given Infusion"))

@@ -32,11 +32,11 @@ Namespace Datamate.Mediware.CAS.Core
                 "ORDER BY I.order_time, I.slno", "OpnKey", opnKey, "Pending", pendingFlag)
         End Function
 
-        ''' <summary>Records the given time, given-by, checked-by and saving user of each listed order, by its ItemSlno.</summary>
+        ''' <summary>Records the given time, given-by (unless one is stored), checked-by and saving user of each listed order, by its ItemSlno.</summary>
         Public Sub SaveERGivenMedication(ByVal ERMedicationList As List(Of ERMedicationDto), ByVal opnKey As Integer)
             Using con = OpenConnection(), tran = con.BeginTransaction()
                 For Each objERMedicationDto In ERMedicationList
-                    NewCommand(con, "UPDATE er_stat_medication SET given_time = @GivenTime, given_by = @GivenBy, checked_by = @CheckedBy, us_code = @USCode " &
+                    NewCommand(con, "UPDATE er_stat_medication SET given_time = @GivenTime, given_by = COALESCE(NULLIF(given_by, ''), @GivenBy), checked_by = @CheckedBy, us_code = @USCode " &
                                "WHERE opn_key = @OpnKey AND item_slno = @SlNo",
                                "GivenTime", objERMedicationDto.GivenTime, "GivenBy", objERMedicationDto.GivenBY, "CheckedBy", objERMedicationDto.CheckedBy,
                                "USCode", objERMedicationDto.USCode, "OpnKey", opnKey, "SlNo", objERMedicationDto.SlNo).ExecuteNonQuery()
@@ -45,12 +45,12 @@ Namespace Datamate.Mediware.CAS.Core
             End Using
         End Sub
 
-        ''' <summary>Records the start and end time, given-by, checked-by and saving user of each listed infusion that has a start time, by its Slno.</summary>
+        ''' <summary>Records the start and end time, given-by (unless one is stored), checked-by and saving user of each listed infusion that has a start time, by its Slno.</summary>
         Public Sub SaveERGivenInfusion(ByVal ERINFList As List(Of ERInfusionDto), ByVal opnKey As Integer)
             Using con = OpenConnection(), tran = con.BeginTransaction()
                 For Each objERInfusionDto In ERINFList
                     If objERInfusionDto.StartTime = Nothing Then Continue For
-                    NewCommand(con, "UPDATE er_infusion SET start_time = @StartTime, end_time = @EndTime, given_by = @GivenBy, checked_by = @CheckedBy, us_code = @UserCode " &
+                    NewCommand(con, "UPDATE er_infusion SET start_time = @StartTime, end_time = @EndTime, given_by = COALESCE(NULLIF(given_by, ''), @GivenBy), checked_by = @CheckedBy, us_code = @UserCode " &
                                "WHERE opn_key = @OpnKey AND slno = @SlNo",
                                "StartTime", objERInfusionDto.StartTime, "EndTime", If(objERInfusionDto.EndTime = Nothing, Nothing, CType(objERInfusionDto.EndTime, Object)),
                                "GivenBy", objERInfusionDto.GivenBY, "CheckedBy", objERInfusionDto.CheckedBy,
