@@ -273,7 +273,7 @@ Public Class CareDesk_ERPendingStatMedication
                         End If
                     End If
 
-                    ERINFList.Add(objERInfusionDto)
+                    If CType(Me.rptPendingInf.Items(i).FindControl("txtStartTime"), HtmlInputText).Value <> "" Then ERINFList.Add(objERInfusionDto)
                 Next
             End With
             If ERINFList.Count > 0 Then

@@ -61,9 +61,11 @@ Public Class PageTests
     End Function
 
     <Fact>
-    Public Sub AVisitWithoutOrdersShowsEmptyListsAndHasNothingToSave()
+    Public Sub AVisitWithoutOrdersShowsEmptyListsAndNothingEnteredIsNotSaved()
         Dim session As New PageSession(visit, "TNU1")
         Assert.Equal(4, session.Html.Split({">Sorry, no item is there to show.<"}, StringSplitOptions.None).Length - 1)
         Assert.Contains("ShowError('Warning','There is no data to save');", session.Save())
+        visit.AddInfusion("Inf-1")
+        Assert.DoesNotContain("ShowSuccess", New PageSession(visit, "TNU1").Save())
     End Sub
 End Class
