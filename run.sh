@@ -63,7 +63,7 @@ http {
 CONF
   nginx -c "$RUN/nginx.conf"
   for _ in $(seq 60); do
-    curl -s -o /dev/null "$PAGE_URL/CareDesk/ERPendingStatMedication.aspx" && return 0
+    curl -sf -o /dev/null "$PAGE_URL/CareDesk/ERPendingStatMedication.aspx" && return 0
     sleep 1
   done
   echo "the page did not answer; see $RUN/fastcgi.log" >&2
