@@ -79,9 +79,8 @@ Public Class caredesk_erpendingstatmedication_aspx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control2() As HtmlHead
         Dim ctrl As New HtmlHead("head")
-        Dim title As HtmlTitle = Me.__BuildControl__control3()
         Dim parser As IParserAccessor = CType(ctrl, IParserAccessor)
-        parser.AddParsedSubObject(title)
+        parser.AddParsedSubObject(Me.__BuildControl__control3())
         parser.AddParsedSubObject(Me.__BuildControl__control4())
         parser.AddParsedSubObject(Me.__BuildControl__control5())
         parser.AddParsedSubObject(Me.__BuildControl__control6())
@@ -430,9 +429,8 @@ Public Class caredesk_erpendingstatmedication_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control10(ByVal __ctrl As Control)
-        Dim row As DataBoundLiteralControl = Me.__BuildControl__control11()
         Dim parser As IParserAccessor = CType(__ctrl, IParserAccessor)
-        parser.AddParsedSubObject(row)
+        parser.AddParsedSubObject(Me.__BuildControl__control11())
         parser.AddParsedSubObject(Me.__BuildControl__control12())
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
         parser.AddParsedSubObject(Me.__BuildControl__control13())
@@ -946,9 +944,8 @@ Public Class caredesk_erpendingstatmedication_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control33(ByVal __ctrl As Control)
-        Dim row As DataBoundLiteralControl = Me.__BuildControl__control34()
         Dim parser As IParserAccessor = CType(__ctrl, IParserAccessor)
-        parser.AddParsedSubObject(row)
+        parser.AddParsedSubObject(Me.__BuildControl__control34())
         parser.AddParsedSubObject(Me.__BuildControl__control35())
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
         parser.AddParsedSubObject(Me.__BuildControl__control36())
@@ -1283,9 +1280,8 @@ Public Class caredesk_erpendingstatmedication_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control63(ByVal __ctrl As Control)
-        Dim row As DataBoundLiteralControl = Me.__BuildControl__control64()
         Dim parser As IParserAccessor = CType(__ctrl, IParserAccessor)
-        parser.AddParsedSubObject(row)
+        parser.AddParsedSubObject(Me.__BuildControl__control64())
         parser.AddParsedSubObject(Me.__BuildControl__control65())
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
         parser.AddParsedSubObject(Me.__BuildControl__control66())
@@ -1770,9 +1766,8 @@ Public Class caredesk_erpendingstatmedication_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control82(ByVal __ctrl As Control)
-        Dim row As DataBoundLiteralControl = Me.__BuildControl__control83()
         Dim parser As IParserAccessor = CType(__ctrl, IParserAccessor)
-        parser.AddParsedSubObject(row)
+        parser.AddParsedSubObject(Me.__BuildControl__control83())
         parser.AddParsedSubObject(Me.__BuildControl__control84())
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
         parser.AddParsedSubObject(Me.__BuildControl__control85())
@@ -1904,8 +1899,7 @@ Public Class caredesk_erpendingstatmedication_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control109(ByVal __ctrl As UpdatePanelTriggerCollection)
-        Dim trigger As AsyncPostBackTrigger = Me.__BuildControl__control110()
-        __ctrl.Add(trigger)
+        __ctrl.Add(Me.__BuildControl__control110())
     End Sub
 
     <DebuggerNonUserCode()>
